@@ -8,9 +8,7 @@ Public Class CustomFTPLog
         ' Failures are swallowed so logging can never throw back into the code that emitted the
         ' trace.
         Try
-            Dim logger As New Logger
-            logger = frm_main.GetLoggerInstance
-            logger.WriteLog("FTP", message, LogType.Information)
+            frm_main.GetLoggerInstance.WriteLog("FTP", message, LogType.Information)
         Catch ex As Exception
 
         End Try
@@ -22,9 +20,7 @@ Public Class CustomFTPLog
     ''' </summary>
     Public Overrides Sub WriteLine(message As String)
         Try
-            Dim logger As New Logger
-            logger = frm_main.GetLoggerInstance
-            logger.WriteLog("FTP", message, LogType.Information)
+            frm_main.GetLoggerInstance.WriteLog("FTP", message, LogType.Information)
         Catch ex As Exception
 
         End Try
