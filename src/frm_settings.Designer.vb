@@ -26,7 +26,7 @@ Partial Class frm_settings
         Me.cmd_save = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.chk_generate_file_name = New System.Windows.Forms.CheckBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmd_browse_default_file_path = New System.Windows.Forms.Button()
         Me.txt_default_file_path = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.chk_default_encrypt = New System.Windows.Forms.CheckBox()
@@ -67,7 +67,7 @@ Partial Class frm_settings
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.chk_generate_file_name)
-        Me.GroupBox1.Controls.Add(Me.Button1)
+        Me.GroupBox1.Controls.Add(Me.cmd_browse_default_file_path)
         Me.GroupBox1.Controls.Add(Me.txt_default_file_path)
         Me.GroupBox1.Controls.Add(Me.Label5)
         Me.GroupBox1.Controls.Add(Me.chk_default_encrypt)
@@ -96,14 +96,14 @@ Partial Class frm_settings
         Me.chk_generate_file_name.Text = "Dateiname aus Beschreibung generieren"
         Me.chk_generate_file_name.UseVisualStyleBackColor = True
         '
-        'Button1
+        'cmd_browse_default_file_path
         '
-        Me.Button1.Location = New System.Drawing.Point(334, 96)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(95, 23)
-        Me.Button1.TabIndex = 21
-        Me.Button1.Text = "Durchsuchen"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmd_browse_default_file_path.Location = New System.Drawing.Point(334, 96)
+        Me.cmd_browse_default_file_path.Name = "cmd_browse_default_file_path"
+        Me.cmd_browse_default_file_path.Size = New System.Drawing.Size(95, 23)
+        Me.cmd_browse_default_file_path.TabIndex = 21
+        Me.cmd_browse_default_file_path.Text = "Durchsuchen"
+        Me.cmd_browse_default_file_path.UseVisualStyleBackColor = True
         '
         'txt_default_file_path
         '
@@ -311,7 +311,7 @@ Partial Class frm_settings
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txt_default_upper As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmd_browse_default_file_path As System.Windows.Forms.Button
     Friend WithEvents txt_default_file_path As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents FBD_Default_File_Location As System.Windows.Forms.FolderBrowserDialog

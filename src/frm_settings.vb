@@ -1,6 +1,6 @@
 Public Class frm_settings
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub cmd_browse_default_file_path_Click(sender As Object, e As EventArgs) Handles cmd_browse_default_file_path.Click
         If FBD_Default_File_Location.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             txt_default_file_path.Text = FBD_Default_File_Location.SelectedPath
         End If

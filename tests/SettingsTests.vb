@@ -7,12 +7,12 @@ Public Class SettingsTests
         Dim picked = IO.Directory.CreateDirectory("picked").FullName
         dialog.FBD_Default_File_Location.SelectedPath = picked
         WhenShown(Sub(f) f.AcceptButton.PerformClick())
-        dialog.Button1.PerformClick()
+        dialog.cmd_browse_default_file_path.PerformClick()
         Assert.Equal(picked, dialog.txt_default_file_path.Text)
 
         dialog.txt_default_file_path.Text = "kept"
         WhenShown(Sub(f) f.CancelButton.PerformClick())
-        dialog.Button1.PerformClick()
+        dialog.cmd_browse_default_file_path.PerformClick()
         Assert.Equal("kept", dialog.txt_default_file_path.Text)
     End Sub
 
