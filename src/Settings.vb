@@ -17,7 +17,7 @@ Public Class Settings
        ''' Starts as an empty list so that reading ExcludedFileList on a fresh instance never
        ''' yields Nothing.
        ''' </summary>
-       Private _list_exluded_files As New System.Collections.Generic.List(Of String)
+       Private _list_excluded_files As New System.Collections.Generic.List(Of String)
 
        Public Property DefaultUpper() As String
            Get
@@ -110,10 +110,10 @@ Public Class Settings
        ''' </summary>
        Public Property ExcludedFileList() As List(Of String)
            Get
-               Return Me._list_exluded_files
+               Return Me._list_excluded_files
            End Get
            Set(ByVal value As List(Of String))
-               _list_exluded_files = value
+               _list_excluded_files = value
            End Set
        End Property
 

@@ -41,7 +41,7 @@ Partial Class frm_settings
         Me.FBD_Default_File_Location = New System.Windows.Forms.FolderBrowserDialog()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.chk_clearqueue_after_create = New System.Windows.Forms.CheckBox()
-        Me.chk_usefoldername_as_packaagename = New System.Windows.Forms.CheckBox()
+        Me.chk_usefoldername_as_packagename = New System.Windows.Forms.CheckBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.list_excluded_files = New System.Windows.Forms.ListBox()
@@ -201,7 +201,7 @@ Partial Class frm_settings
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.chk_clearqueue_after_create)
-        Me.GroupBox2.Controls.Add(Me.chk_usefoldername_as_packaagename)
+        Me.GroupBox2.Controls.Add(Me.chk_usefoldername_as_packagename)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 223)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(440, 75)
@@ -219,15 +219,15 @@ Partial Class frm_settings
         Me.chk_clearqueue_after_create.Text = "SFDL Datei Queue nach erstellen leeren"
         Me.chk_clearqueue_after_create.UseVisualStyleBackColor = True
         '
-        'chk_usefoldername_as_packaagename
+        'chk_usefoldername_as_packagename
         '
-        Me.chk_usefoldername_as_packaagename.AutoSize = True
-        Me.chk_usefoldername_as_packaagename.Location = New System.Drawing.Point(6, 19)
-        Me.chk_usefoldername_as_packaagename.Name = "chk_usefoldername_as_packaagename"
-        Me.chk_usefoldername_as_packaagename.Size = New System.Drawing.Size(213, 17)
-        Me.chk_usefoldername_as_packaagename.TabIndex = 0
-        Me.chk_usefoldername_as_packaagename.Text = "Ordnername als Paketname verwenden"
-        Me.chk_usefoldername_as_packaagename.UseVisualStyleBackColor = True
+        Me.chk_usefoldername_as_packagename.AutoSize = True
+        Me.chk_usefoldername_as_packagename.Location = New System.Drawing.Point(6, 19)
+        Me.chk_usefoldername_as_packagename.Name = "chk_usefoldername_as_packagename"
+        Me.chk_usefoldername_as_packagename.Size = New System.Drawing.Size(213, 17)
+        Me.chk_usefoldername_as_packagename.TabIndex = 0
+        Me.chk_usefoldername_as_packagename.Text = "Ordnername als Paketname verwenden"
+        Me.chk_usefoldername_as_packagename.UseVisualStyleBackColor = True
         '
         'GroupBox3
         '
@@ -318,7 +318,7 @@ Partial Class frm_settings
     Friend WithEvents chk_generate_file_name As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents chk_clearqueue_after_create As System.Windows.Forms.CheckBox
-    Friend WithEvents chk_usefoldername_as_packaagename As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_usefoldername_as_packagename As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents cmd_add_exclude_file As System.Windows.Forms.Button
     Friend WithEvents cmd_remove_exclude_file As System.Windows.Forms.Button

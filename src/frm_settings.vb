@@ -23,7 +23,7 @@ Public Class frm_settings
             app_settings.DefaultSFDLFileSaveLocation = txt_default_file_path.Text
             app_settings.DefaultUpper = txt_default_upper.Text
             app_settings.GenerateFileNameWithDescription = chk_generate_file_name.Checked
-            app_settings.UseFolderNameAsPackagename = chk_usefoldername_as_packaagename.Checked
+            app_settings.UseFolderNameAsPackagename = chk_usefoldername_as_packagename.Checked
             app_settings.ClearSFDLFileQueueAfterCreation = chk_clearqueue_after_create.Checked
 
             'Excluded files list
@@ -56,7 +56,7 @@ Public Class frm_settings
         chk_default_encrypt.Checked = app_settings.DefaultEncryptionEnabled
         chk_generate_file_name.Checked = app_settings.GenerateFileNameWithDescription
         chk_clearqueue_after_create.Checked = app_settings.ClearSFDLFileQueueAfterCreation
-        chk_usefoldername_as_packaagename.Checked = app_settings.UseFolderNameAsPackagename
+        chk_usefoldername_as_packagename.Checked = app_settings.UseFolderNameAsPackagename
 
         'Fill list of excluded files
         list_excluded_files.Items.Clear()

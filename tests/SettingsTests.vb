@@ -59,7 +59,7 @@ Public Class SettingsTests
         dialog.num_default_max_threads.Value = 5
         dialog.chk_default_encrypt.Checked = True
         dialog.chk_generate_file_name.Checked = True
-        dialog.chk_usefoldername_as_packaagename.Checked = True
+        dialog.chk_usefoldername_as_packagename.Checked = True
         dialog.chk_clearqueue_after_create.Checked = True
         dialog.list_excluded_files.Items.AddRange({"*.nfo", "*.txt"})
         Dim captions As New List(Of String)

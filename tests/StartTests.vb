@@ -29,7 +29,7 @@ Public Class StartTests
                       Dim shown As frm_settings = f
                       fields = {shown.txt_default_upper.Text, shown.txt_default_desc.Text, shown.txt_default_password.Text, shown.txt_default_file_path.Text}
                       threads = shown.num_default_max_threads.Value
-                      checks = {shown.chk_default_encrypt.Checked, shown.chk_generate_file_name.Checked, shown.chk_usefoldername_as_packaagename.Checked, shown.chk_clearqueue_after_create.Checked}
+                      checks = {shown.chk_default_encrypt.Checked, shown.chk_generate_file_name.Checked, shown.chk_usefoldername_as_packagename.Checked, shown.chk_clearqueue_after_create.Checked}
                       rules = shown.list_excluded_files.Items.Cast(Of String)().ToArray()
                       f.Close()
                   End Sub)
