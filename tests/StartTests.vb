@@ -24,7 +24,7 @@ Public Class StartTests
             .UseFolderNameAsPackagename = True, .ClearSFDLFileQueueAfterCreation = True,
             .ExcludedFileList = New List(Of String) From {"*.nfo", "*.txt"}}
         ' Read while the dialog is open, asserted after it is closed.
-        Dim fields As String() = Nothing, threads As Decimal, checks As Boolean(), rules As String() = Nothing
+        Dim fields As String() = Nothing, threads As Decimal, checks As Boolean() = Nothing, rules As String() = Nothing
         WhenShown(Sub(f)
                       Dim shown As frm_settings = f
                       fields = {shown.txt_default_upper.Text, shown.txt_default_desc.Text, shown.txt_default_password.Text, shown.txt_default_file_path.Text}
